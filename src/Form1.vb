@@ -6,6 +6,8 @@ Imports JacksonSoft_TC
 Imports System.Management
 Public Class Form1
 
+    Private pk As New ProductKey
+
 #Region "Split"
     Private Sub btnSplit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSplit.Click
         If Not File.Exists(txtInput.Text) Then
@@ -58,7 +60,7 @@ Public Class Form1
     Private Sub bwSplit_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwSplit.DoWork
         ' The part names are built from the input's file name. For "C:\data\sales.csv" the parts
         ' are "sales-1.csv", "sales-2.csv" and so on, in the output folder.
-        Dim strInput As String = txtInput.Text.Substring(txtInput.Text.LastIndexOf("\") + 1)
+        Dim strInput As String = txtInput.Text.Substring(txtInput.Text.LastIndexOfAny("\/".ToCharArray) + 1)
         Dim fName As String = strInput.Substring(0, strInput.LastIndexOf("."))
         Dim fExt As String = strInput.Substring(strInput.LastIndexOf(".") + 1)
         Dim Folder As String = txtOutput.Text
