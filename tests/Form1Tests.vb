@@ -21,23 +21,19 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    Private Function Split(ByVal f As Form1, ByVal input As String, ByVal output As String, ByVal lines As String) As String()
-        f.txtInput.Text = input
-        f.txtOutput.Text = output
-        f.txtLines.Text = lines
-        f.btnSplit.PerformClick()
-        WaitUntil(Function() f.btnSplit.Enabled AndAlso f.lblStatus.Text = "Ready")
-        Return Directory.GetFiles(output).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n).ToArray
-    End Function
-
     <Fact>
     Sub Split_WritesPartsWithTheHeaderAndStopsAfterThreeInLite()
         Dim input As String = Path.Combine(NewFolder(), "sales.csv")
         File.WriteAllLines(input, {"h", "r1", "r2", "r3", "r4", "r5", "r6"})
         Dim output As String = NewFolder()
         Using f As Form1 = ShowForm()
+            f.txtInput.Text = input
+            f.txtOutput.Text = output
+            f.txtLines.Text = "2"
             f.chkHasHeader.Checked = True
-            Assert.Equal({"sales-1.csv", "sales-2.csv", "sales-3.csv"}, Split(f, input, output, "2"))
+            f.btnSplit.PerformClick()
+            WaitUntil(Function() f.btnSplit.Enabled AndAlso f.lblStatus.Text = "Ready")
+            Assert.Equal({"sales-1.csv", "sales-2.csv", "sales-3.csv"}, Directory.GetFiles(output).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
             Assert.Equal({"h", "r1"}, File.ReadAllLines(Path.Combine(output, "sales-1.csv")))
             Assert.Equal({"h", "r2", "r3"}, File.ReadAllLines(Path.Combine(output, "sales-2.csv")))
             Assert.Equal({"h", "r4", "r5"}, File.ReadAllLines(Path.Combine(output, "sales-3.csv")))
