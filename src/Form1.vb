@@ -61,8 +61,9 @@ Public Class Form1
         ' The part names are built from the input's file name. For "C:\data\sales.csv" the parts
         ' are "sales-1.csv", "sales-2.csv" and so on, in the output folder.
         Dim strInput As String = txtInput.Text.Substring(txtInput.Text.LastIndexOfAny("\/".ToCharArray) + 1)
-        Dim fName As String = strInput.Substring(0, strInput.LastIndexOf("."))
-        Dim fExt As String = strInput.Substring(strInput.LastIndexOf(".") + 1)
+        ' fExt keeps its dot and is empty for a name without extension.
+        Dim fName As String = Path.GetFileNameWithoutExtension(strInput)
+        Dim fExt As String = Path.GetExtension(strInput)
         Dim Folder As String = txtOutput.Text
         If Not Directory.Exists(Folder) Then
             Directory.CreateDirectory(Folder)
@@ -70,8 +71,8 @@ Public Class Form1
         Dim iFile As Integer = 1
         ' Part 1 is opened before any line is read, so an input with no lines still yields an
         ' empty "-1" file.
-        Dim sw As StreamWriter = IO.File.CreateText(Folder & "\" & fName & "-" & iFile & "." & fExt)
-        lblStatus.Text = "Writing to file...." & fName & "-" & iFile & "." & fExt & "..."
+        Dim sw As StreamWriter = IO.File.CreateText(Folder & "\" & fName & "-" & iFile & fExt)
+        lblStatus.Text = "Writing to file...." & fName & "-" & iFile & fExt & "..."
         Application.DoEvents()
         Dim i As Integer = 0
         Dim hasHeader As Boolean = True
@@ -94,12 +95,13 @@ Public Class Form1
                 sw.Close()
                 iFile += 1
                 ' When pk.IsActive is set, the loop stops before part 4 is created. That leaves at
-                ' most 3 parts, and any remaining lines are not written.
-                If iFile > 3 And pk.IsActive Then
+                ' most 3 parts, and any remaining lines are not written. It also stops when no line
+                ' is left, so no part is made for the header alone.
+                If (iFile > 3 And pk.IsActive) Or sr.Peek = -1 Then
                     Exit While
                 End If
-                sw = IO.File.CreateText(Folder & "\" & fName & "-" & iFile & "." & fExt)
-                lblStatus.Text = "Writing to file...." & fName & "-" & iFile & "." & fExt & "..."
+                sw = IO.File.CreateText(Folder & "\" & fName & "-" & iFile & fExt)
+                lblStatus.Text = "Writing to file...." & fName & "-" & iFile & fExt & "..."
                 Application.DoEvents()
                 If chkHasHeader.Checked Then
                     sw.WriteLine(Header)
@@ -111,17 +113,21 @@ Public Class Form1
     End Sub
 
     Private Sub bwSplit_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwSplit.RunWorkerCompleted
-        lblStatus.Text = "Task Completed!"
-        Application.DoEvents()
-        Dim strMessage As String = "Do you wish to go to its location?"
-        If pk.IsActive Then
-            strMessage += vbNewLine & "NOTE: In CSV Mania - Lite version, maximum of 3 files are given to restricted coverage."
-        End If
-        Dim mbox As MsgBoxResult = MsgBox(strMessage, MsgBoxStyle.OkCancel + MsgBoxStyle.Information)
-        If mbox = MsgBoxResult.Ok Then
-            ' The path is quoted so that a folder with spaces reaches explorer.exe as one
-            ' argument.
-            Process.Start("explorer.exe", """" & txtOutput.Text & """")
+        If e.Error IsNot Nothing Then
+            MsgBox("Error: " & e.Error.Message, MsgBoxStyle.Information)
+        Else
+            lblStatus.Text = "Task Completed!"
+            Application.DoEvents()
+            Dim strMessage As String = "Do you wish to go to its location?"
+            If pk.IsActive Then
+                strMessage += vbNewLine & "NOTE: In CSV Mania - Lite version, maximum of 3 files are given to restricted coverage."
+            End If
+            Dim mbox As MsgBoxResult = MsgBox(strMessage, MsgBoxStyle.OkCancel + MsgBoxStyle.Information)
+            If mbox = MsgBoxResult.Ok Then
+                ' The path is quoted so that a folder with spaces reaches explorer.exe as one
+                ' argument.
+                Process.Start("explorer.exe", """" & txtOutput.Text & """")
+            End If
         End If
         btnFolder.Enabled = True
         btnSplit.Enabled = True
@@ -267,7 +273,7 @@ Public Class Form1
                 sr.Close()
             Next
             sw.Close()
-        Catch e1 As Exception : MsgBox("Error: " & e1.Message, MsgBoxStyle.Information)
+        Catch e1 As Exception : MsgBox("Error: " & e1.Message, MsgBoxStyle.Information) : e.Cancel = True
         End Try
     End Sub
 
@@ -284,20 +290,26 @@ Public Class Form1
             MsgBox("Please specify an output file!", MsgBoxStyle.Information)
             Exit Sub
         End If
+        ' bwMerge_RunWorkerCompleted enables the button again.
+        btnMerge.Enabled = False
         bwMerge.RunWorkerAsync()
     End Sub
 
     Private Sub bwMerge_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwMerge.RunWorkerCompleted
-        lblStatus.Text = "Task Completed!"
-        Application.DoEvents()
-        Dim strMessage As String = "Do you wish to go to its location?"
-        If pk.IsActive Then
-            strMessage += vbNewLine & "NOTE: In CSV Mania - Lite version, maximum of 10 rows per each file is merged for restricted coverage."
+        ' A failed merge has already shown its error in bwMerge_DoWork, which then sets e.Cancel.
+        If Not e.Cancelled Then
+            lblStatus.Text = "Task Completed!"
+            Application.DoEvents()
+            Dim strMessage As String = "Do you wish to go to its location?"
+            If pk.IsActive Then
+                strMessage += vbNewLine & "NOTE: In CSV Mania - Lite version, maximum of 10 rows per each file is merged for restricted coverage."
+            End If
+            Dim mbox As MsgBoxResult = MsgBox(strMessage, MsgBoxStyle.OkCancel + MsgBoxStyle.Information)
+            If mbox = MsgBoxResult.Ok Then
+                Process.Start("explorer.exe", """" & IO.Path.GetDirectoryName(txtMergeOutput.Text) & """")
+            End If
         End If
-        Dim mbox As MsgBoxResult = MsgBox(strMessage, MsgBoxStyle.OkCancel + MsgBoxStyle.Information)
-        If mbox = MsgBoxResult.Ok Then
-            Process.Start("explorer.exe", """" & IO.Path.GetDirectoryName(txtMergeOutput.Text) & """")
-        End If
+        btnMerge.Enabled = True
         lblStatus.Text = "Ready"
     End Sub
 

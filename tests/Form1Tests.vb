@@ -43,9 +43,9 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub Split_ChecksTheInputFileAndTheLinesPerPart()
-        Dim input As String = Path.Combine(NewFolder(), "sales.csv")
-        File.WriteAllLines(input, {"h", "r1"})
+    Sub Split_ChecksItsInputAndReportsAFailedRun()
+        Dim input As String = Path.Combine(NewFolder(), "sales")
+        File.WriteAllLines(input, {"h", "r1", "r2"})
         Dim output As String = NewFolder()
         Using f As Form1 = ShowForm()
             f.txtInput.Text = input & ".missing"
@@ -55,7 +55,16 @@ Public Class Form1Tests
             f.txtLines.Text = "0"
             f.btnSplit.PerformClick()
             Assert.Equal(2, Dialogs)
+            f.txtLines.Text = "2"
+            f.txtOutput.Text = Path.Combine(input, "parts")
+            f.btnSplit.PerformClick()
+            WaitUntil(Function() f.btnSplit.Enabled)
+            Assert.Equal({3, 0}, {Dialogs, Questions})
             Assert.Empty(Directory.GetFiles(output))
+            f.txtOutput.Text = output
+            f.btnSplit.PerformClick()
+            WaitUntil(Function() f.btnSplit.Enabled)
+            Assert.Equal({"sales-1", "sales-2"}, Directory.GetFiles(output).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
         End Using
     End Sub
 
@@ -109,7 +118,9 @@ Public Class Form1Tests
             f.txtMergeOutput.Text = output
             f.chkIgnore.Checked = True
             f.btnMerge.PerformClick()
-            WaitUntil(Function() Dialogs = 1)
+            f.btnMerge.PerformClick()
+            WaitUntil(Function() f.btnMerge.Enabled)
+            Assert.Equal(1, Dialogs)
             Assert.Equal({"A header", "A 1", "A 2", "B 1", "B 2", "C 1", "C 2"}, File.ReadAllLines(output))
         End Using
     End Sub

@@ -7,12 +7,15 @@ Imports System.Reflection
 Module FormDriver
 
     Public Dialogs As Integer
+    ' Dialogs that offer Cancel, such as "Do you wish to go to its location?".
+    Public Questions As Integer
     Private answer As DialogResult
     Private keyText As String
     Private answered As New List(Of Form)
 
     Function ShowForm(Optional ByVal dialogAnswer As DialogResult = DialogResult.Cancel, Optional ByVal key As String = "") As CSVSaM.Form1
         Dialogs = 0
+        Questions = 0
         answer = dialogAnswer
         keyText = key
         Dim f As New CSVSaM.Form1
@@ -30,6 +33,7 @@ Module FormDriver
             If TypeOf dialog Is CSVSaM.Form1 OrElse answered.Contains(dialog) Then Continue For
             answered.Add(dialog)
             Dialogs += 1
+            If dialog.Controls.OfType(Of Button).Any(Function(b) b.Text = "Cancel") Then Questions += 1
             For Each box As TextBox In dialog.Controls.OfType(Of TextBox)()
                 box.Text = keyText
             Next
