@@ -1,9 +1,5 @@
 Imports System.IO
-Imports System.ComponentModel
-Imports System.Drawing.Printing
-Imports System.Runtime.InteropServices
 Imports JacksonSoft_TC
-Imports System.Management
 Public Class Form1
 
     Private pk As New ProductKey
