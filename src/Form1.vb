@@ -160,7 +160,6 @@ Public Class Form1
     Private Sub ProcessImage(ByVal fileName As String)
         Try
             If (File.Exists(fileName)) Then
-                Dim tmp As String = System.IO.Path.GetTempPath + "\" + System.IO.Path.GetFileNameWithoutExtension(fileName) + ".png"
                 Dim r As New CSVObj(fileName)
                 AddHandler r.ReloadClick, AddressOf MoveUp
                 AddHandler r.MoveDownClick, AddressOf MoveDown
@@ -181,9 +180,8 @@ Public Class Form1
         ' so controls keep their positions and Names.
         Dim selCount As Integer = Val(sender.Name) - 1
         Dim tmp As String = CType(imgPanel.Controls(selCount), CSVObj).FilePath
-        Dim str As String = CType(imgPanel.Controls(selCount), CSVObj).FilePath
         CType(imgPanel.Controls(selCount), CSVObj).FilePath = CType(imgPanel.Controls(selCount - 1), CSVObj).FilePath
-        CType(imgPanel.Controls(selCount - 1), CSVObj).FilePath = str
+        CType(imgPanel.Controls(selCount - 1), CSVObj).FilePath = tmp
     End Sub
 
     Private Sub MoveDown(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -212,10 +210,10 @@ Public Class Form1
         If imgPanel.Controls.Count = 1 Then
             CType(imgPanel.Controls(0), CSVObj).Button1.Enabled = False
             CType(imgPanel.Controls(0), CSVObj).Button2.Enabled = False
-            CType(imgPanel.Controls(0), CSVObj).Name = "1"
+            imgPanel.Controls(0).Name = "1"
         Else
             For I As Short = 1 To imgPanel.Controls.Count
-                CType(imgPanel.Controls(I - 1), CSVObj).Name = I.ToString
+                imgPanel.Controls(I - 1).Name = I.ToString
                 Select Case I
                     Case 1
                         CType(imgPanel.Controls(I - 1), CSVObj).Button1.Enabled = False
