@@ -47,7 +47,7 @@ Partial Class Form1
         Me.txtMergeOutput = New System.Windows.Forms.TextBox
         Me.btnBrowser = New System.Windows.Forms.Button
         Me.btnSelect = New System.Windows.Forms.Button
-        Me.imgPanel = New System.Windows.Forms.FlowLayoutPanel
+        Me.filePanel = New System.Windows.Forms.FlowLayoutPanel
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.lblStatus = New System.Windows.Forms.ToolStripStatusLabel
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
@@ -279,7 +279,7 @@ Partial Class Form1
         '
         'SplitContainer4.Panel2
         '
-        Me.SplitContainer4.Panel2.Controls.Add(Me.imgPanel)
+        Me.SplitContainer4.Panel2.Controls.Add(Me.filePanel)
         Me.SplitContainer4.Size = New System.Drawing.Size(600, 245)
         Me.SplitContainer4.SplitterDistance = 55
         Me.SplitContainer4.SplitterWidth = 1
@@ -364,16 +364,16 @@ Partial Class Form1
         Me.btnSelect.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.btnSelect.UseVisualStyleBackColor = True
         '
-        'imgPanel
+        'filePanel
         '
-        Me.imgPanel.AllowDrop = True
-        Me.imgPanel.AutoScroll = True
-        Me.imgPanel.BackColor = System.Drawing.Color.White
-        Me.imgPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.imgPanel.Location = New System.Drawing.Point(0, 0)
-        Me.imgPanel.Name = "imgPanel"
-        Me.imgPanel.Size = New System.Drawing.Size(599, 185)
-        Me.imgPanel.TabIndex = 3
+        Me.filePanel.AllowDrop = True
+        Me.filePanel.AutoScroll = True
+        Me.filePanel.BackColor = System.Drawing.Color.White
+        Me.filePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.filePanel.Location = New System.Drawing.Point(0, 0)
+        Me.filePanel.Name = "filePanel"
+        Me.filePanel.Size = New System.Drawing.Size(599, 185)
+        Me.filePanel.TabIndex = 3
         '
         'StatusStrip1
         '
@@ -465,7 +465,7 @@ Partial Class Form1
     Friend WithEvents txtMergeOutput As System.Windows.Forms.TextBox
     Friend WithEvents btnBrowser As System.Windows.Forms.Button
     Friend WithEvents btnSelect As System.Windows.Forms.Button
-    Friend WithEvents imgPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents filePanel As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents btnMerge As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox

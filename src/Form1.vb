@@ -145,11 +145,11 @@ Public Class Form1
             For Each file As String In ofd.FileNames
                 ' When pk.IsActive is set, adding stops once the panel holds 5 files. Files
                 ' already added stay.
-                If imgPanel.Controls.Count >= 5 And pk.IsActive Then
+                If filePanel.Controls.Count >= 5 And pk.IsActive Then
                     MsgBox("CSV Mania Lite version can handle only 5 files." & vbNewLine & "Buy the Pro version to remove limitations.", MsgBoxStyle.Information)
                     Exit For
                 Else
-                    ProcessImage(file)
+                    AddFile(file)
                 End If
             Next
             SetMoveButtons()
@@ -157,17 +157,17 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub ProcessImage(ByVal fileName As String)
+    Private Sub AddFile(ByVal fileName As String)
         Try
             If (File.Exists(fileName)) Then
                 Dim r As New CSVObj(fileName)
                 AddHandler r.ReloadClick, AddressOf MoveUp
                 AddHandler r.MoveDownClick, AddressOf MoveDown
                 AddHandler r.DeleteClick, AddressOf DeleteRecord
-                Me.imgPanel.Controls.Add(r)
-                ' Each control's Name holds its 1-based position in imgPanel. MoveUp, MoveDown and
+                Me.filePanel.Controls.Add(r)
+                ' Each control's Name holds its 1-based position in filePanel. MoveUp, MoveDown and
                 ' DeleteRecord depend on this.
-                Me.imgPanel.Controls(Me.imgPanel.Controls.Count - 1).Name = Me.imgPanel.Controls.Count
+                Me.filePanel.Controls(Me.filePanel.Controls.Count - 1).Name = Me.filePanel.Controls.Count
             Else
                 Throw New Exception("Error: Unable to find input file")
             End If
@@ -179,23 +179,23 @@ Public Class Form1
         ' Name minus one gives the control index. Moving swaps only FilePath between neighbours,
         ' so controls keep their positions and Names.
         Dim selCount As Integer = Val(sender.Name) - 1
-        Dim tmp As String = CType(imgPanel.Controls(selCount), CSVObj).FilePath
-        CType(imgPanel.Controls(selCount), CSVObj).FilePath = CType(imgPanel.Controls(selCount - 1), CSVObj).FilePath
-        CType(imgPanel.Controls(selCount - 1), CSVObj).FilePath = tmp
+        Dim tmp As String = CType(filePanel.Controls(selCount), CSVObj).FilePath
+        CType(filePanel.Controls(selCount), CSVObj).FilePath = CType(filePanel.Controls(selCount - 1), CSVObj).FilePath
+        CType(filePanel.Controls(selCount - 1), CSVObj).FilePath = tmp
     End Sub
 
     Private Sub MoveDown(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim selCount As Integer = Val(sender.Name) - 1
-        Dim tmp As String = CType(imgPanel.Controls(selCount), CSVObj).FilePath
-        CType(imgPanel.Controls(selCount), CSVObj).FilePath = CType(imgPanel.Controls(selCount + 1), CSVObj).FilePath
-        CType(imgPanel.Controls(selCount + 1), CSVObj).FilePath = tmp
+        Dim tmp As String = CType(filePanel.Controls(selCount), CSVObj).FilePath
+        CType(filePanel.Controls(selCount), CSVObj).FilePath = CType(filePanel.Controls(selCount + 1), CSVObj).FilePath
+        CType(filePanel.Controls(selCount + 1), CSVObj).FilePath = tmp
     End Sub
 
     Private Sub DeleteRecord(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             ' RemoveByKey finds the control by Name, which SetMoveButtons keeps equal to its
             ' position.
-            Me.imgPanel.Controls.RemoveByKey(sender.Name)
+            Me.filePanel.Controls.RemoveByKey(sender.Name)
             SetMoveButtons()
         Catch ex As Exception : MsgBox("Error: Remove failed" & vbNewLine & ex.Message, MsgBoxStyle.Information)
         End Try
@@ -207,23 +207,23 @@ Public Class Form1
     ''' and selCount + 1 within range. With no items left, the loop does not run.
     ''' </summary>
     Private Sub SetMoveButtons()
-        If imgPanel.Controls.Count = 1 Then
-            CType(imgPanel.Controls(0), CSVObj).Button1.Enabled = False
-            CType(imgPanel.Controls(0), CSVObj).Button2.Enabled = False
-            imgPanel.Controls(0).Name = "1"
+        If filePanel.Controls.Count = 1 Then
+            CType(filePanel.Controls(0), CSVObj).Button1.Enabled = False
+            CType(filePanel.Controls(0), CSVObj).Button2.Enabled = False
+            filePanel.Controls(0).Name = "1"
         Else
-            For I As Short = 1 To imgPanel.Controls.Count
-                imgPanel.Controls(I - 1).Name = I.ToString
+            For I As Short = 1 To filePanel.Controls.Count
+                filePanel.Controls(I - 1).Name = I.ToString
                 Select Case I
                     Case 1
-                        CType(imgPanel.Controls(I - 1), CSVObj).Button1.Enabled = False
-                        CType(imgPanel.Controls(I - 1), CSVObj).Button2.Enabled = True
-                    Case imgPanel.Controls.Count
-                        CType(imgPanel.Controls(I - 1), CSVObj).Button1.Enabled = True
-                        CType(imgPanel.Controls(I - 1), CSVObj).Button2.Enabled = False
+                        CType(filePanel.Controls(I - 1), CSVObj).Button1.Enabled = False
+                        CType(filePanel.Controls(I - 1), CSVObj).Button2.Enabled = True
+                    Case filePanel.Controls.Count
+                        CType(filePanel.Controls(I - 1), CSVObj).Button1.Enabled = True
+                        CType(filePanel.Controls(I - 1), CSVObj).Button2.Enabled = False
                     Case Else
-                        CType(imgPanel.Controls(I - 1), CSVObj).Button1.Enabled = True
-                        CType(imgPanel.Controls(I - 1), CSVObj).Button2.Enabled = True
+                        CType(filePanel.Controls(I - 1), CSVObj).Button1.Enabled = True
+                        CType(filePanel.Controls(I - 1), CSVObj).Button2.Enabled = True
                 End Select
             Next
         End If
@@ -234,8 +234,8 @@ Public Class Form1
             ' CreateText replaces any existing file at this path.
             Dim sw As StreamWriter = IO.File.CreateText(txtMergeOutput.Text)
             Dim firstPass As Boolean = True
-            ' Files are merged in the order they appear in imgPanel.
-            For Each tmp As CSVObj In imgPanel.Controls
+            ' Files are merged in the order they appear in filePanel.
+            For Each tmp As CSVObj In filePanel.Controls
                 lblStatus.Text = "Merging... " & Path.GetFileName(tmp.FilePath)
                 Application.DoEvents()
                 Dim headerLine As Boolean = True

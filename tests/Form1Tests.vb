@@ -85,14 +85,14 @@ Public Class Form1Tests
         f.CustomTabControl1.SelectedIndex = 1
         For Each name As String In names
             File.WriteAllLines(Path.Combine(folder, name), {name & " header", name & " 1", name & " 2"})
-            CallPrivate(f, "ProcessImage", Path.Combine(folder, name))
+            CallPrivate(f, "AddFile", Path.Combine(folder, name))
         Next
         CallPrivate(f, "SetMoveButtons")
         Return folder
     End Function
 
     Private Function Items(ByVal f As Form1) As IEnumerable(Of CSVObj)
-        Return f.imgPanel.Controls.Cast(Of CSVObj)()
+        Return f.filePanel.Controls.Cast(Of CSVObj)()
     End Function
 
     <Fact>
@@ -105,8 +105,8 @@ Public Class Form1Tests
             Items(f)(0).btnDelete.PerformClick()
             Assert.Equal({"1", "2"}, Items(f).Select(Function(i) i.Name))
             Assert.Equal({False, True, True, False}, {Items(f)(0).Button1.Enabled, Items(f)(0).Button2.Enabled, Items(f)(1).Button1.Enabled, Items(f)(1).Button2.Enabled})
-            CallPrivate(f, "ProcessImage", Path.Combine(folder, "missing.csv"))
-            Assert.Equal(2, f.imgPanel.Controls.Count)
+            CallPrivate(f, "AddFile", Path.Combine(folder, "missing.csv"))
+            Assert.Equal(2, f.filePanel.Controls.Count)
             Assert.Equal(1, Dialogs)
         End Using
     End Sub
