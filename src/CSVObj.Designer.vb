@@ -20,8 +20,8 @@ Partial Class CSVObj
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.lblFile = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.btnMoveUp = New System.Windows.Forms.Button
+        Me.btnMoveDown = New System.Windows.Forms.Button
         Me.btnDelete = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
@@ -33,23 +33,23 @@ Partial Class CSVObj
         Me.lblFile.Size = New System.Drawing.Size(468, 18)
         Me.lblFile.TabIndex = 0
         '
-        'Button1
+        'btnMoveUp
         '
-        Me.Button1.Location = New System.Drawing.Point(474, 2)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(30, 25)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "▲"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnMoveUp.Location = New System.Drawing.Point(474, 2)
+        Me.btnMoveUp.Name = "btnMoveUp"
+        Me.btnMoveUp.Size = New System.Drawing.Size(30, 25)
+        Me.btnMoveUp.TabIndex = 1
+        Me.btnMoveUp.Text = "▲"
+        Me.btnMoveUp.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnMoveDown
         '
-        Me.Button2.Location = New System.Drawing.Point(506, 2)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(30, 25)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "▼"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnMoveDown.Location = New System.Drawing.Point(506, 2)
+        Me.btnMoveDown.Name = "btnMoveDown"
+        Me.btnMoveDown.Size = New System.Drawing.Size(30, 25)
+        Me.btnMoveDown.TabIndex = 2
+        Me.btnMoveDown.Text = "▼"
+        Me.btnMoveDown.UseVisualStyleBackColor = True
         '
         'btnDelete
         '
@@ -63,8 +63,8 @@ Partial Class CSVObj
         'CSVObj
         '
         Me.Controls.Add(Me.lblFile)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btnMoveUp)
+        Me.Controls.Add(Me.btnMoveDown)
         Me.Controls.Add(Me.btnDelete)
         Me.Name = "CSVObj"
         Me.Size = New System.Drawing.Size(572, 29)
@@ -72,8 +72,8 @@ Partial Class CSVObj
 
     End Sub
     Friend WithEvents lblFile As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnMoveUp As System.Windows.Forms.Button
+    Friend WithEvents btnMoveDown As System.Windows.Forms.Button
     Friend WithEvents btnDelete As System.Windows.Forms.Button
 
 End Class

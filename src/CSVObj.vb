@@ -1,8 +1,8 @@
 Public Class CSVObj
 
-    ' Form1 handles ReloadClick with MoveUp, MoveDownClick with MoveDown and DeleteClick with
+    ' Form1 handles MoveUpClick with MoveUp, MoveDownClick with MoveDown and DeleteClick with
     ' DeleteRecord. Each is raised with this item as sender, since the handlers read its Name.
-    Public Event ReloadClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Event MoveUpClick(ByVal sender As Object, ByVal e As System.EventArgs)
     Public Event MoveDownClick(ByVal sender As Object, ByVal e As System.EventArgs)
     Public Event DeleteClick(ByVal sender As Object, ByVal e As System.EventArgs)
 
@@ -21,11 +21,11 @@ Public Class CSVObj
         End Set
     End Property
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        RaiseEvent ReloadClick(Me, e)
+    Private Sub btnMoveUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoveUp.Click
+        RaiseEvent MoveUpClick(Me, e)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnMoveDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoveDown.Click
         RaiseEvent MoveDownClick(Me, e)
     End Sub
 

@@ -161,7 +161,7 @@ Public Class Form1
         Try
             If (File.Exists(fileName)) Then
                 Dim r As New CSVObj(fileName)
-                AddHandler r.ReloadClick, AddressOf MoveUp
+                AddHandler r.MoveUpClick, AddressOf MoveUp
                 AddHandler r.MoveDownClick, AddressOf MoveDown
                 AddHandler r.DeleteClick, AddressOf DeleteRecord
                 Me.filePanel.Controls.Add(r)
@@ -203,27 +203,27 @@ Public Class Form1
 
     ''' <summary>
     ''' Names are renumbered after every add or delete so that they stay unique and match positions.
-    ''' The first item's Button1 and the last item's Button2 are disabled, which keeps selCount - 1
+    ''' The first item's btnMoveUp and the last item's btnMoveDown are disabled, which keeps selCount - 1
     ''' and selCount + 1 within range. With no items left, the loop does not run.
     ''' </summary>
     Private Sub SetMoveButtons()
         If filePanel.Controls.Count = 1 Then
-            CType(filePanel.Controls(0), CSVObj).Button1.Enabled = False
-            CType(filePanel.Controls(0), CSVObj).Button2.Enabled = False
+            CType(filePanel.Controls(0), CSVObj).btnMoveUp.Enabled = False
+            CType(filePanel.Controls(0), CSVObj).btnMoveDown.Enabled = False
             filePanel.Controls(0).Name = "1"
         Else
             For I As Short = 1 To filePanel.Controls.Count
                 filePanel.Controls(I - 1).Name = I.ToString
                 Select Case I
                     Case 1
-                        CType(filePanel.Controls(I - 1), CSVObj).Button1.Enabled = False
-                        CType(filePanel.Controls(I - 1), CSVObj).Button2.Enabled = True
+                        CType(filePanel.Controls(I - 1), CSVObj).btnMoveUp.Enabled = False
+                        CType(filePanel.Controls(I - 1), CSVObj).btnMoveDown.Enabled = True
                     Case filePanel.Controls.Count
-                        CType(filePanel.Controls(I - 1), CSVObj).Button1.Enabled = True
-                        CType(filePanel.Controls(I - 1), CSVObj).Button2.Enabled = False
+                        CType(filePanel.Controls(I - 1), CSVObj).btnMoveUp.Enabled = True
+                        CType(filePanel.Controls(I - 1), CSVObj).btnMoveDown.Enabled = False
                     Case Else
-                        CType(filePanel.Controls(I - 1), CSVObj).Button1.Enabled = True
-                        CType(filePanel.Controls(I - 1), CSVObj).Button2.Enabled = True
+                        CType(filePanel.Controls(I - 1), CSVObj).btnMoveUp.Enabled = True
+                        CType(filePanel.Controls(I - 1), CSVObj).btnMoveDown.Enabled = True
                 End Select
             Next
         End If
