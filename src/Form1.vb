@@ -71,7 +71,7 @@ Public Class Form1
         lblStatus.Text = "Writing to file...." & fName & "-" & iFile & fExt & "..."
         Application.DoEvents()
         Dim i As Integer = 0
-        Dim hasHeader As Boolean = True
+        Dim headerLine As Boolean = True
         Dim Header As String = String.Empty
         Dim strLine As String
         Dim sr As StreamReader = IO.File.OpenText(txtInput.Text)
@@ -80,9 +80,9 @@ Public Class Form1
             ' The first line is always captured as Header. chkHasHeader only decides whether it is
             ' repeated at the top of later parts. In part 1 it is written and counted like any
             ' other line.
-            If hasHeader Then
+            If headerLine Then
                 Header = strLine
-                hasHeader = False
+                headerLine = False
             End If
             i += 1
             sw.WriteLine(strLine)
@@ -178,17 +178,17 @@ Public Class Form1
     Private Sub MoveUp(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Name minus one gives the control index. Moving swaps only FilePath between neighbours,
         ' so controls keep their positions and Names.
-        Dim selCount As Integer = Val(sender.Name) - 1
-        Dim tmp As String = CType(filePanel.Controls(selCount), CSVObj).FilePath
-        CType(filePanel.Controls(selCount), CSVObj).FilePath = CType(filePanel.Controls(selCount - 1), CSVObj).FilePath
-        CType(filePanel.Controls(selCount - 1), CSVObj).FilePath = tmp
+        Dim selIndex As Integer = Val(sender.Name) - 1
+        Dim tmp As String = CType(filePanel.Controls(selIndex), CSVObj).FilePath
+        CType(filePanel.Controls(selIndex), CSVObj).FilePath = CType(filePanel.Controls(selIndex - 1), CSVObj).FilePath
+        CType(filePanel.Controls(selIndex - 1), CSVObj).FilePath = tmp
     End Sub
 
     Private Sub MoveDown(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim selCount As Integer = Val(sender.Name) - 1
-        Dim tmp As String = CType(filePanel.Controls(selCount), CSVObj).FilePath
-        CType(filePanel.Controls(selCount), CSVObj).FilePath = CType(filePanel.Controls(selCount + 1), CSVObj).FilePath
-        CType(filePanel.Controls(selCount + 1), CSVObj).FilePath = tmp
+        Dim selIndex As Integer = Val(sender.Name) - 1
+        Dim tmp As String = CType(filePanel.Controls(selIndex), CSVObj).FilePath
+        CType(filePanel.Controls(selIndex), CSVObj).FilePath = CType(filePanel.Controls(selIndex + 1), CSVObj).FilePath
+        CType(filePanel.Controls(selIndex + 1), CSVObj).FilePath = tmp
     End Sub
 
     Private Sub DeleteRecord(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -203,8 +203,8 @@ Public Class Form1
 
     ''' <summary>
     ''' Names are renumbered after every add or delete so that they stay unique and match positions.
-    ''' The first item's btnMoveUp and the last item's btnMoveDown are disabled, which keeps selCount - 1
-    ''' and selCount + 1 within range. With no items left, the loop does not run.
+    ''' The first item's btnMoveUp and the last item's btnMoveDown are disabled, which keeps
+    ''' selIndex - 1 and selIndex + 1 within range. With no items left, the loop does not run.
     ''' </summary>
     Private Sub SetMoveButtons()
         If filePanel.Controls.Count = 1 Then
